@@ -8,7 +8,7 @@ Public Class EditorTests
 
     Private ReadOnly forms As NorriNia.My.MyProject.MyForms = NorriNia.My.MyProject.Forms
 
-    Friend Shared Sub Pump(ByVal milliseconds As Integer)
+    Private Shared Sub Pump(ByVal milliseconds As Integer)
         Dim until = Date.Now.AddMilliseconds(milliseconds)
         Do While Date.Now < until
             Application.DoEvents()

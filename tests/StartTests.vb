@@ -1,7 +1,7 @@
 Public Class StartTests
 
     ''' <summary>
-    ''' Each top-level window on the display, as its id and title.
+    ''' Each window on the display, as its id and title.
     ''' </summary>
     Private Shared Function Windows() As String()
         Dim info As New ProcessStartInfo("xwininfo", "-root -tree") With {.RedirectStandardOutput = True, .UseShellExecute = False}
