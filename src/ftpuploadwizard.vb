@@ -12,7 +12,11 @@ Public Class ftpuploadwizard
             Exit Sub
         End If
 
-        My.Computer.Network.UploadFile(filetoupload.Text, site.Text + OpenFileDialog1.SafeFileName, username.Text, password.Text)
+        Try
+            My.Computer.Network.UploadFile(filetoupload.Text, site.Text + IO.Path.GetFileName(filetoupload.Text), username.Text, password.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
     Private Sub site_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles site.TextChanged

@@ -35,6 +35,23 @@ Public Class PublishTests
             wizard.filetoupload.Text = page
             wizard.Button1.PerformClick()
             Assert.Equal("<h1>published</h1>", IO.File.ReadAllText(IO.Path.Combine(served, "index.html")))
+
+            Dim typed = IO.Path.Combine(root, "about.html")
+            IO.File.WriteAllText(typed, "<h1>about</h1>")
+            wizard.filetoupload.Text = typed
+            wizard.Button1.PerformClick()
+            Assert.Equal("<h1>about</h1>", IO.File.ReadAllText(IO.Path.Combine(served, "about.html")))
+
+            Dim reported As Form = Nothing
+            Dim closer As New Timer With {.Interval = 100, .Enabled = True}
+            AddHandler closer.Tick, Sub()
+                                        reported = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(shown) shown.Modal)
+                                        If reported IsNot Nothing Then reported.Close()
+                                    End Sub
+            wizard.password.Text = "wrong"
+            wizard.Button1.PerformClick()
+            closer.Dispose()
+            Assert.NotNull(reported)
             wizard.Dispose()
         Finally
             server.Kill()
