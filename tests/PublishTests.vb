@@ -46,7 +46,7 @@ Public Class PublishTests
             Dim closer As New Timer With {.Interval = 100, .Enabled = True}
             AddHandler closer.Tick, Sub()
                                         reported = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(shown) shown.Modal)
-                                        If reported IsNot Nothing Then reported.Close()
+                                        If reported IsNot Nothing Then closer.Stop() : reported.Close()
                                     End Sub
             wizard.password.Text = "wrong"
             wizard.Button1.PerformClick()
