@@ -1,5 +1,4 @@
 Option Explicit On
-Imports NorriNia.Editor
 
 Public Class newproject
 
